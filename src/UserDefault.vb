@@ -1,0 +1,4 @@
+Namespace UserDefault
+    Public Class cUserDefault
+    End Class
+End Namespace
