@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 
 Module WinMain
     Public MYUSER As New UserDefault.cUserDefault
-    Public MyDeviceLoost As Boolean
+    Public MyDeviceLost As Boolean
     ''' <summary>
     ''' Windows Forms and COM-based DirectX need a single-threaded apartment.
     ''' </summary>
